@@ -1,0 +1,46 @@
+Public Class frmABMProductos
+
+    Private Sub ProductosBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles ProductosBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit push the pending edit into the row. Without them, UpdateAll skips
+        ' it.
+        Me.Validate()
+        Me.ProductosBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.DrugstoreDataSet)
+
+    End Sub
+
+    Private Sub frmABMProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.CategoriasTableAdapter.Fill(Me.DrugstoreDataSet.categorias)
+        Me.ProductosTableAdapter.Fill(Me.DrugstoreDataSet.productos)
+
+    End Sub
+
+    Private Sub FillByActivaToolStripButton_Click(sender As System.Object, e As System.EventArgs)
+        Try
+            Me.CategoriasTableAdapter.FillByActiva(Me.DrugstoreDataSet.categorias)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub ProductosLimpiarBindingItem_Click(sender As System.Object, e As System.EventArgs) Handles ProductosLimpiarBindingItem.Click
+        Me.ProductosBindingSource.RemoveFilter()
+        txtBuscoDesc.Text = ""
+    End Sub
+
+    Private Sub txtBuscoDesc_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtBuscoDesc.TextChanged
+        ' Blank or spaces-only input clears the filter instead of applying one.
+        If Trim(txtBuscoDesc.Text) = "" Then
+            Me.ProductosBindingSource.RemoveFilter()
+        Else
+            ' Both * and % act as wildcards here, so the text matches anywhere in the description.
+            ' Single quotes are doubled to keep the literal closed.
+            Me.ProductosBindingSource.Filter = "descripcion LIKE '*" & Replace(Trim(txtBuscoDesc.Text), "'", "''") + "%'"
+        End If
+    End Sub
+
+    Private Sub txtBuscoDesc_Click(sender As System.Object, e As System.EventArgs) Handles txtBuscoDesc.Click
+
+    End Sub
+End Class
