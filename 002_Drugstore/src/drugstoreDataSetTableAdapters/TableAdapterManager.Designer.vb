@@ -1,0 +1,194 @@
+Namespace drugstoreDataSetTableAdapters
+    
+    '''<summary>
+    '''Saves the changes of a drugstoreDataSet through its table adapters, on one connection and in one transaction.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapterManager")>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _categoriasTableAdapter As categoriasTableAdapter
+        
+        Private _productosTableAdapter As productosTableAdapter
+        
+        Private _ventasTableAdapter As ventasTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        Public Property categoriasTableAdapter() As categoriasTableAdapter
+            Get
+                Return Me._categoriasTableAdapter
+            End Get
+            Set
+                Me._categoriasTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property productosTableAdapter() As productosTableAdapter
+            Get
+                Return Me._productosTableAdapter
+            End Get
+            Set
+                Me._productosTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property ventasTableAdapter() As ventasTableAdapter
+            Get
+                Return Me._ventasTableAdapter
+            End Get
+            Set
+                Me._ventasTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Saves every changed row of the tables whose adapter is set. Inserts and updates go parents first
+        '''(categorias, productos, ventas), deletes children first. All of it is committed, or on an error
+        '''rolled back and the error thrown again, with the rows left as they were.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As drugstoreDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim tables As New Global.System.Collections.Generic.List(Of Global.System.Data.DataTable)()
+            Dim updaters As New Global.System.Collections.Generic.List(Of Global.System.Func(Of Global.System.Data.DataRow(), Integer))()
+            Dim adapters As New Global.System.Collections.Generic.List(Of Global.System.Data.SqlClient.SqlDataAdapter)()
+            Dim workConnection As Global.System.Data.SqlClient.SqlConnection = Nothing
+            If (Not (Me._categoriasTableAdapter) Is Nothing) Then
+                workConnection = Me._categoriasTableAdapter.Connection
+                tables.Add(dataSet.categorias)
+                updaters.Add(AddressOf Me._categoriasTableAdapter.Update)
+                adapters.Add(Me._categoriasTableAdapter.Adapter)
+            End If
+            If (Not (Me._productosTableAdapter) Is Nothing) Then
+                If (workConnection Is Nothing) Then
+                    workConnection = Me._productosTableAdapter.Connection
+                End If
+                tables.Add(dataSet.productos)
+                updaters.Add(AddressOf Me._productosTableAdapter.Update)
+                adapters.Add(Me._productosTableAdapter.Adapter)
+            End If
+            If (Not (Me._ventasTableAdapter) Is Nothing) Then
+                If (workConnection Is Nothing) Then
+                    workConnection = Me._ventasTableAdapter.Connection
+                End If
+                tables.Add(dataSet.ventas)
+                updaters.Add(AddressOf Me._ventasTableAdapter.Update)
+                adapters.Add(Me._ventasTableAdapter.Adapter)
+            End If
+            If (workConnection Is Nothing) Then
+                Throw New Global.System.ArgumentException("TableAdapterManager contains no connection information. Set each TableAdapterManager TableAdapter property to a valid TableAdapter instance.")
+            End If
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = dataSet.Copy
+            End If
+            Dim workConnOpened As Boolean = false
+            If ((workConnection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
+                workConnection.Open
+                workConnOpened = true
+            End If
+            Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
+            Me.Enlist(workConnection, workTransaction)
+            For Each adapter As Global.System.Data.SqlClient.SqlDataAdapter In adapters
+                adapter.AcceptChangesDuringUpdate = false
+            Next
+            Dim savedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim result As Integer = 0
+            Try 
+                Dim firstPass As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.Added
+                Dim secondPass As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.ModifiedCurrent
+                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                    firstPass = Global.System.Data.DataViewRowState.ModifiedCurrent
+                    secondPass = Global.System.Data.DataViewRowState.Added
+                End If
+                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {firstPass, secondPass}
+                    For i As Integer = 0 To tables.Count - 1
+                        result = (result + Me.UpdateRows(updaters(i), tables(i), state, savedRows))
+                    Next
+                Next
+                For i As Integer = tables.Count - 1 To 0 Step -1
+                    result = (result + Me.UpdateRows(updaters(i), tables(i), Global.System.Data.DataViewRowState.Deleted, savedRows))
+                Next
+                workTransaction.Commit
+                For Each row As Global.System.Data.DataRow In savedRows
+                    row.AcceptChanges
+                Next
+            Catch ex As Global.System.Exception
+                workTransaction.Rollback
+                If (Not (backupDataSet) Is Nothing) Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw
+            Finally
+                Me.Enlist(workConnection, Nothing)
+                If workConnOpened Then
+                    workConnection.Close
+                End If
+            End Try
+            Return result
+        End Function
+        
+        Private Sub Enlist(ByVal connection As Global.System.Data.SqlClient.SqlConnection, ByVal transaction As Global.System.Data.SqlClient.SqlTransaction)
+            If (Not (Me._categoriasTableAdapter) Is Nothing) Then
+                Me._categoriasTableAdapter.Connection = connection
+                Me._categoriasTableAdapter.Transaction = transaction
+            End If
+            If (Not (Me._productosTableAdapter) Is Nothing) Then
+                Me._productosTableAdapter.Connection = connection
+                Me._productosTableAdapter.Transaction = transaction
+            End If
+            If (Not (Me._ventasTableAdapter) Is Nothing) Then
+                Me._ventasTableAdapter.Connection = connection
+                Me._ventasTableAdapter.Transaction = transaction
+            End If
+        End Sub
+        
+        Private Function UpdateRows(ByVal update As Global.System.Func(Of Global.System.Data.DataRow(), Integer), ByVal table As Global.System.Data.DataTable, ByVal state As Global.System.Data.DataViewRowState, ByVal savedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+            Dim rows() As Global.System.Data.DataRow = table.Select(Nothing, Nothing, state)
+            If (rows.Length = 0) Then
+                Return 0
+            End If
+            savedRows.AddRange(rows)
+            Return update(rows)
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+    
+End Namespace
