@@ -235,7 +235,7 @@ Partial Class frmABMCategorias
         '
         'ActivaCheckBox
         '
-        Me.ActivaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CategoriasBindingSource, "Activa", True))
+        Me.ActivaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CategoriasBindingSource, "Activa", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.ActivaCheckBox.Location = New System.Drawing.Point(95, 87)
         Me.ActivaCheckBox.Name = "ActivaCheckBox"
         Me.ActivaCheckBox.Size = New System.Drawing.Size(104, 24)

@@ -386,7 +386,7 @@ Partial Class frmABMProductos
         '
         'ActivoCheckBox
         '
-        Me.ActivoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProductosBindingSource, "activo", True))
+        Me.ActivoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProductosBindingSource, "activo", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.ActivoCheckBox.Location = New System.Drawing.Point(254, 35)
         Me.ActivoCheckBox.Name = "ActivoCheckBox"
         Me.ActivoCheckBox.Size = New System.Drawing.Size(104, 24)

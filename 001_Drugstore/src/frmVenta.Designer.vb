@@ -191,6 +191,7 @@ Partial Class frmVenta
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdmDataGridViewTextBoxColumn, Me.FechaDataGridViewTextBoxColumn, Me.NroventaDataGridViewTextBoxColumn, Me.IdDataGridViewTextBoxColumn, Me.CantidadDataGridViewTextBoxColumn, Me.PreciounitarioDataGridViewTextBoxColumn, Me.SubtotalDataGridViewTextBoxColumn})

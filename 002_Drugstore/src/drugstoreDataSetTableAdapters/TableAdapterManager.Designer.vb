@@ -120,6 +120,10 @@ Namespace drugstoreDataSetTableAdapters
                 adapter.AcceptChangesDuringUpdate = false
             Next
             Dim savedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim addedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            For Each table As Global.System.Data.DataTable In tables
+                addedRows.AddRange(table.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added))
+            Next
             Dim result As Integer = 0
             Try 
                 Dim firstPass As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.Added
@@ -145,6 +149,14 @@ Namespace drugstoreDataSetTableAdapters
                 If (Not (backupDataSet) Is Nothing) Then
                     dataSet.Clear
                     dataSet.Merge(backupDataSet)
+                Else
+                    'The inserts were rolled back: their rows are to be inserted again.
+                    For Each row As Global.System.Data.DataRow In addedRows
+                        If (row.RowState = Global.System.Data.DataRowState.Modified) Then
+                            row.AcceptChanges
+                            row.SetAdded
+                        End If
+                    Next
                 End If
                 Throw
             Finally
@@ -172,7 +184,8 @@ Namespace drugstoreDataSetTableAdapters
         End Sub
         
         Private Function UpdateRows(ByVal update As Global.System.Func(Of Global.System.Data.DataRow(), Integer), ByVal table As Global.System.Data.DataTable, ByVal state As Global.System.Data.DataViewRowState, ByVal savedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
-            Dim rows() As Global.System.Data.DataRow = table.Select(Nothing, Nothing, state)
+            'An inserted row that its refresh left modified is not updated again.
+            Dim rows() As Global.System.Data.DataRow = Global.System.Linq.Enumerable.ToArray(Global.System.Linq.Enumerable.Except(table.Select(Nothing, Nothing, state), savedRows))
             If (rows.Length = 0) Then
                 Return 0
             End If
