@@ -10,6 +10,8 @@ Public Class frmABMProductos
     End Sub
 
     Private Sub frmABMProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Mono sizes an empty ToolStripTextBox by its text, to nothing: keep the search box wide enough to type in.
+        Me.txtBuscoDesc.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.CategoriasTableAdapter.Fill(Me.DrugstoreDataSet.categorias)
         Me.ProductosTableAdapter.Fill(Me.DrugstoreDataSet.productos)
 

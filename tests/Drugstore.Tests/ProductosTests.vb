@@ -69,6 +69,7 @@ Public Class ProductosTests
         Dim form As frmABMProductos = Open()
         Dim shown = Function() form.ProductosBindingSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("descripcion"))).ToArray()
 
+        Assert.True(form.txtBuscoDesc.Width >= 100)
         form.txtBuscoDesc.Text = "profeno"
         Assert.Equal({"Ibuprofeno 400", "Ibuprofeno 600"}, shown())
         form.txtBuscoDesc.Text = "D'Ag"
