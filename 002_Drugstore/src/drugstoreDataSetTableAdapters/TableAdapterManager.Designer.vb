@@ -70,44 +70,29 @@ Namespace drugstoreDataSetTableAdapters
         '''rolled back and the error thrown again, with the rows left as they were.
         '''</summary>
         Public Overridable Function UpdateAll(ByVal dataSet As drugstoreDataSet) As Integer
-            If (dataSet Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("dataSet")
-            End If
             If (dataSet.HasChanges = false) Then
                 Return 0
             End If
             Dim tables As New Global.System.Collections.Generic.List(Of Global.System.Data.DataTable)()
             Dim updaters As New Global.System.Collections.Generic.List(Of Global.System.Func(Of Global.System.Data.DataRow(), Integer))()
-            Dim adapters As New Global.System.Collections.Generic.List(Of Global.System.Data.SqlClient.SqlDataAdapter)()
             Dim workConnection As Global.System.Data.SqlClient.SqlConnection = Nothing
             If (Not (Me._categoriasTableAdapter) Is Nothing) Then
-                workConnection = Me._categoriasTableAdapter.Connection
                 tables.Add(dataSet.categorias)
                 updaters.Add(AddressOf Me._categoriasTableAdapter.Update)
-                adapters.Add(Me._categoriasTableAdapter.Adapter)
+                Me._categoriasTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                workConnection = If(workConnection, Me._categoriasTableAdapter.Connection)
             End If
             If (Not (Me._productosTableAdapter) Is Nothing) Then
-                If (workConnection Is Nothing) Then
-                    workConnection = Me._productosTableAdapter.Connection
-                End If
                 tables.Add(dataSet.productos)
                 updaters.Add(AddressOf Me._productosTableAdapter.Update)
-                adapters.Add(Me._productosTableAdapter.Adapter)
+                Me._productosTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                workConnection = If(workConnection, Me._productosTableAdapter.Connection)
             End If
             If (Not (Me._ventasTableAdapter) Is Nothing) Then
-                If (workConnection Is Nothing) Then
-                    workConnection = Me._ventasTableAdapter.Connection
-                End If
                 tables.Add(dataSet.ventas)
                 updaters.Add(AddressOf Me._ventasTableAdapter.Update)
-                adapters.Add(Me._ventasTableAdapter.Adapter)
-            End If
-            If (workConnection Is Nothing) Then
-                Throw New Global.System.ArgumentException("TableAdapterManager contains no connection information. Set each TableAdapterManager TableAdapter property to a valid TableAdapter instance.")
-            End If
-            Dim backupDataSet As Global.System.Data.DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then
-                backupDataSet = dataSet.Copy
+                Me._ventasTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                workConnection = If(workConnection, Me._ventasTableAdapter.Connection)
             End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
@@ -116,9 +101,6 @@ Namespace drugstoreDataSetTableAdapters
             End If
             Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
             Me.Enlist(workConnection, workTransaction)
-            For Each adapter As Global.System.Data.SqlClient.SqlDataAdapter In adapters
-                adapter.AcceptChangesDuringUpdate = false
-            Next
             Dim savedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
             Dim addedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
             For Each table As Global.System.Data.DataTable In tables
@@ -126,13 +108,7 @@ Namespace drugstoreDataSetTableAdapters
             Next
             Dim result As Integer = 0
             Try 
-                Dim firstPass As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.Added
-                Dim secondPass As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.ModifiedCurrent
-                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    firstPass = Global.System.Data.DataViewRowState.ModifiedCurrent
-                    secondPass = Global.System.Data.DataViewRowState.Added
-                End If
-                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {firstPass, secondPass}
+                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent}
                     For i As Integer = 0 To tables.Count - 1
                         result = (result + Me.UpdateRows(updaters(i), tables(i), state, savedRows))
                     Next
@@ -146,18 +122,13 @@ Namespace drugstoreDataSetTableAdapters
                 Next
             Catch ex As Global.System.Exception
                 workTransaction.Rollback
-                If (Not (backupDataSet) Is Nothing) Then
-                    dataSet.Clear
-                    dataSet.Merge(backupDataSet)
-                Else
-                    'The inserts were rolled back: their rows are to be inserted again.
-                    For Each row As Global.System.Data.DataRow In addedRows
-                        If (row.RowState = Global.System.Data.DataRowState.Modified) Then
-                            row.AcceptChanges
-                            row.SetAdded
-                        End If
-                    Next
-                End If
+                'The inserts were rolled back: their rows are to be inserted again.
+                For Each row As Global.System.Data.DataRow In addedRows
+                    If (row.RowState = Global.System.Data.DataRowState.Modified) Then
+                        row.AcceptChanges
+                        row.SetAdded
+                    End If
+                Next
                 Throw
             Finally
                 Me.Enlist(workConnection, Nothing)
@@ -199,8 +170,6 @@ Namespace drugstoreDataSetTableAdapters
         Public Enum UpdateOrderOption
             
             InsertUpdateDelete = 0
-            
-            UpdateInsertDelete = 1
         End Enum
     End Class
     
