@@ -42,7 +42,6 @@ Public Class TdsSession
                     Case &H1 : RunBatch(Encoding.Unicode.GetString(message, AllHeadersLength(message), message.Length - AllHeadersLength(message)), Nothing, response, False)
                     Case &H3 : RunRpc(message, response)
                     Case &HE : RunTransactionRequest(message, response)
-                    Case &H6 : WriteDone(response, &H20US, 0, 0)
                     Case Else : Exit Do
                 End Select
                 SendMessage(CType(response.BaseStream, MemoryStream).ToArray())
@@ -203,27 +202,16 @@ Public Class TdsSession
                 Select Case type
                     Case &H26 : Return If(length = 8, BitConverter.ToInt64(data, 0), CLng(BitConverter.ToInt32(data, 0)))
                     Case &H68 : Return CLng(data(0))
-                    Case &H6D : Return If(length = 4, CDbl(BitConverter.ToSingle(data, 0)), BitConverter.ToDouble(data, 0))
+                    Case &H6D : Return CDbl(BitConverter.ToSingle(data, 0))
                     Case Else
                         Dim moment As Date = BaseDate.AddDays(BitConverter.ToInt32(data, 0)).AddTicks(CLng(Math.Round(BitConverter.ToInt32(data, 4) * 10000000.0 / 300)))
                         Return moment.ToString("yyyy-MM-dd HH:mm:ss.fffffff", CultureInfo.InvariantCulture)
                 End Select
             Case &HE7
-                Dim maxLength As UShort = r.ReadUInt16()
-                r.ReadBytes(5)
-                If maxLength <> &HFFFFUS Then
-                    Dim length As UShort = r.ReadUInt16()
-                    If length = &HFFFFUS Then Return DBNull.Value
-                    Return Encoding.Unicode.GetString(r.ReadBytes(length))
-                End If
-                If r.ReadUInt64() = ULong.MaxValue Then Return DBNull.Value
-                Dim text As New MemoryStream()
-                Do
-                    Dim chunk As Integer = r.ReadInt32()
-                    If chunk = 0 Then Exit Do
-                    text.Write(r.ReadBytes(chunk), 0, chunk)
-                Loop
-                Return Encoding.Unicode.GetString(text.ToArray())
+                r.ReadBytes(7)
+                Dim length As UShort = r.ReadUInt16()
+                If length = &HFFFFUS Then Return DBNull.Value
+                Return Encoding.Unicode.GetString(r.ReadBytes(length))
             Case Else
                 Throw New NotSupportedException(String.Format("TDS type 0x{0:X2} is not supported by the stand-in.", type))
         End Select
@@ -283,7 +271,6 @@ Public Class TdsSession
                 Case types(i) = "bigint", types(i) = "integer" : w.Write(New Byte() {&H26, 8})
                 Case types(i) = "bit" : w.Write(New Byte() {&H68, 1})
                 Case types(i) = "real" : w.Write(New Byte() {&H6D, 4})
-                Case types(i) = "float" : w.Write(New Byte() {&H6D, 8})
                 Case types(i) = "datetime" : w.Write(New Byte() {&H6F, 8})
                 Case Else
                     w.Write(CByte(&HE7))
@@ -299,7 +286,7 @@ Public Class TdsSession
             w.Write(CByte(&HD1))
             For i As Integer = 0 To reader.FieldCount - 1
                 Dim data As Byte() = If(reader.IsDBNull(i), Nothing, ValueBytes(reader, i, types(i)))
-                Dim isText As Boolean = Array.IndexOf({"int", "bigint", "integer", "bit", "real", "float", "datetime"}, types(i)) < 0
+                Dim isText As Boolean = Array.IndexOf({"int", "bigint", "integer", "bit", "real", "datetime"}, types(i)) < 0
                 If data Is Nothing Then
                     If isText Then w.Write(&HFFFFUS) Else w.Write(CByte(0))
                 Else
@@ -318,7 +305,6 @@ Public Class TdsSession
             Case "bigint", "integer" : Return BitConverter.GetBytes(reader.GetInt64(i))
             Case "bit" : Return New Byte() {If(reader.GetInt64(i) <> 0, CByte(1), CByte(0))}
             Case "real" : Return BitConverter.GetBytes(CSng(reader.GetDouble(i)))
-            Case "float" : Return BitConverter.GetBytes(reader.GetDouble(i))
             Case "datetime" : Return DateTimeBytes(Date.Parse(reader.GetString(i), CultureInfo.InvariantCulture))
             Case Else : Return Encoding.Unicode.GetBytes(Convert.ToString(reader.GetValue(i), CultureInfo.InvariantCulture))
         End Select
