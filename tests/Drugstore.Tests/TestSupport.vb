@@ -49,7 +49,7 @@ Friend Module TestSupport
 
     Public Function AddProduct(categoria As Long, descripcion As String, stock As Long, stockminimo As Long) As Long
         Dim data As New drugstoreDataSet()
-        Dim row As drugstoreDataSet.productosRow = data.productos.AddproductosRow(categoria, descripcion, "P-" & descripcion.Length, stock, stockminimo, 1.5F, 2.25F, True)
+        Dim row As drugstoreDataSet.productosRow = data.productos.AddproductosRow(categoria, descripcion, "LAB-7", stock, stockminimo, 1.5F, 2.25F, True)
         Dim manager As New TableAdapterManager With {.productosTableAdapter = New productosTableAdapter()}
         manager.UpdateAll(data)
         Return row.id
