@@ -4,14 +4,25 @@ Public Class frmABMProductos
         ' Validate and EndEdit push the pending edit into the row. Without them, UpdateAll skips
         ' it.
         Me.Validate()
+        WriteTypedField()
         Me.ProductosBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DrugstoreDataSet)
 
     End Sub
 
+    ' Mono does not implement Validate, and its AddNew does not take the field still being typed in:
+    ' write it, as Validate does. Handles runs this before the navigator's own AddNew.
+    Private Sub WriteTypedField() Handles BindingNavigatorAddNewItem.Click
+        For Each binding As Binding In Me.ActiveControl.DataBindings
+            binding.WriteValue()
+        Next
+    End Sub
+
     Private Sub frmABMProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Mono sizes an empty ToolStripTextBox by its text, to nothing: keep the search box wide enough to type in.
         Me.txtBuscoDesc.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+        ' Mono's AddNew stays on the current row: move to the new one after the navigator has added it.
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.ProductosBindingSource.MoveLast()
         Me.CategoriasTableAdapter.Fill(Me.DrugstoreDataSet.categorias)
         Me.ProductosTableAdapter.Fill(Me.DrugstoreDataSet.productos)
 
@@ -38,6 +49,8 @@ Public Class frmABMProductos
         Else
             ' Both * and % act as wildcards here, so the text matches anywhere in the description.
             ' Single quotes are doubled to keep the literal closed.
+            ' Mono keeps a position past a shorter list: the search starts from the first row.
+            Me.ProductosBindingSource.MoveFirst()
             Me.ProductosBindingSource.Filter = "descripcion LIKE '*" & Replace(Trim(txtBuscoDesc.Text), "'", "''") + "%'"
         End If
     End Sub
