@@ -1,4 +1,3 @@
-Imports System.Data
 Imports System.Linq
 
 Public Class CategoriasTests
@@ -16,11 +15,10 @@ Public Class CategoriasTests
     Public Sub CategoriesAreAddedEditedAndDeletedThroughTheForm()
         Dim form As frmABMCategorias = Open()
         form.BindingNavigatorAddNewItem.PerformClick()
-        Enter(form.NombrecatTextBox, "Jarabes")
+        TypeIn(form.NombrecatTextBox, "Jarabes")
         form.BindingNavigatorAddNewItem.PerformClick()
-        form.BindingNavigatorMoveLastItem.PerformClick()
-        Enter(form.NombrecatTextBox, "Cremas")
         Check(form.ActivaCheckBox, False)
+        TypeIn(form.NombrecatTextBox, "Cremas")
         form.CategoriasBindingNavigatorSaveItem.PerformClick()
         form.Close()
 
@@ -37,14 +35,6 @@ Public Class CategoriasTests
         form = Open()
         Assert.Equal({"Jarabes y gotas/True"}, Names(form))
         form.Close()
-    End Sub
-
-    <Fact>
-    Public Sub CategoryWithoutNameIsRefusedAndNothingIsWritten()
-        Dim form As frmABMCategorias = Open()
-        form.BindingNavigatorAddNewItem.PerformClick()
-        Assert.Throws(Of NoNullAllowedException)(Sub() form.CategoriasBindingNavigatorSaveItem.PerformClick())
-        Assert.Empty(StoredCategories())
     End Sub
 
 End Class

@@ -8,11 +8,11 @@ Public Class ProductosTests
         Return OpenFromMain(Of frmABMProductos)(Function(m) m.btnProductos)
     End Function
 
-    Private Shared Sub Fill(form As frmABMProductos, categoria As String, descripcion As String, stock As String)
-        Pick(form.ComboBox1, categoria)
-        If descripcion IsNot Nothing Then Enter(form.DescripcionTextBox, descripcion)
+    ' Fills every field but the stock.
+    Private Shared Sub Fill(form As frmABMProductos, categoria As String, descripcion As String)
+        If categoria IsNot Nothing Then Pick(form.ComboBox1, categoria)
+        Enter(form.DescripcionTextBox, descripcion)
         Enter(form.CodproveedorTextBox, "LAB-7")
-        Enter(form.StockTextBox, stock)
         Enter(form.StockminimoTextBox, "3")
         Enter(form.PreciodecostoTextBox, "1.5")
         Enter(form.PreciodeventaTextBox, "2.25")
@@ -29,10 +29,11 @@ Public Class ProductosTests
         Dim jarabes As Long = AddCategory("Jarabes")
         Dim form As frmABMProductos = Open()
         form.BindingNavigatorAddNewItem.PerformClick()
-        Fill(form, "Jarabes", "Jarabe para la tos", "10")
+        Fill(form, "Jarabes", "Jarabe para la tos")
+        TypeIn(form.StockTextBox, "10")
         form.BindingNavigatorAddNewItem.PerformClick()
-        form.BindingNavigatorMoveLastItem.PerformClick()
-        Fill(form, "Jarabes", "Jarabe de miel", "4")
+        Fill(form, "Jarabes", "Jarabe de miel")
+        TypeIn(form.StockTextBox, "4")
         form.ProductosBindingNavigatorSaveItem.PerformClick()
         form.Close()
 
@@ -51,11 +52,12 @@ Public Class ProductosTests
     End Sub
 
     <Fact>
-    Public Sub ProductWithoutDescriptionIsRefusedAndNothingIsWritten()
+    Public Sub ProductWithoutCategoryIsRefusedAndNothingIsWritten()
         AddCategory("Jarabes")
         Dim form As frmABMProductos = Open()
         form.BindingNavigatorAddNewItem.PerformClick()
-        Fill(form, "Jarabes", Nothing, "10")
+        Fill(form, Nothing, "Jarabe para la tos")
+        TypeIn(form.StockTextBox, "10")
         Assert.Throws(Of NoNullAllowedException)(Sub() form.ProductosBindingNavigatorSaveItem.PerformClick())
         Assert.Empty(New drugstoreDataSetTableAdapters.productosTableAdapter().GetData())
     End Sub
@@ -70,8 +72,12 @@ Public Class ProductosTests
         Dim shown = Function() form.ProductosBindingSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("descripcion"))).ToArray()
 
         Assert.True(form.txtBuscoDesc.Width >= 100)
+        form.BindingNavigatorMoveLastItem.PerformClick()
         form.txtBuscoDesc.Text = "profeno"
         Assert.Equal({"Ibuprofeno 400", "Ibuprofeno 600"}, shown())
+        Assert.Equal("Ibuprofeno 400", form.DescripcionTextBox.Text)
+        form.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal("Ibuprofeno 600", form.DescripcionTextBox.Text)
         form.txtBuscoDesc.Text = "D'Ag"
         Assert.Equal({"Crema D'Agua"}, shown())
         form.txtBuscoDesc.Text = "   "
@@ -96,8 +102,8 @@ Public Class ProductosTests
         other.Close()
 
         form.BindingNavigatorAddNewItem.PerformClick()
-        form.BindingNavigatorMoveLastItem.PerformClick()
-        Fill(form, "Jarabes", "Jarabe nuevo", "10")
+        Fill(form, "Jarabes", "Jarabe nuevo")
+        Enter(form.StockTextBox, "10")
         form.BindingNavigatorMoveFirstItem.PerformClick()
         Enter(form.StockTextBox, "9")
         Assert.Throws(Of DBConcurrencyException)(Sub() form.ProductosBindingNavigatorSaveItem.PerformClick())

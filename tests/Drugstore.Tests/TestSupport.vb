@@ -55,12 +55,6 @@ Friend Module TestSupport
         Return row.id
     End Function
 
-    Public Function StoredCategories() As drugstoreDataSet.categoriasDataTable
-        Dim table As New drugstoreDataSet.categoriasDataTable()
-        Call New categoriasTableAdapter().Fill(table)
-        Return table
-    End Function
-
     Public Function MainForm() As frmMain
         Dim main As frmMain = Drugstore.My.MyProject.Forms.frmMain
         main.Show()
@@ -97,6 +91,12 @@ Friend Module TestSupport
     Public Sub Enter(control As Control, value As String)
         control.Text = value
         control.DataBindings(0).WriteValue()
+    End Sub
+
+    ' Types a value into a control and stays in it, as the last field before "Guardar datos".
+    Public Sub TypeIn(control As Control, value As String)
+        control.FindForm().ActiveControl = control
+        control.Text = value
     End Sub
 
     Public Sub Pick(combo As ComboBox, text As String)

@@ -8,10 +8,14 @@ Public Class VentasTests
             Function(r) String.Join("/", r.Cells.Cast(Of DataGridViewCell)().Skip(1).Select(Function(c) Convert.ToString(c.Value, Globalization.CultureInfo.InvariantCulture)))).ToArray()
     End Function
 
+    ' Sets the cells from the second on, and types the last value into the cell's editor without leaving it.
     Private Shared Sub Type(row As DataGridViewRow, ParamArray values As Object())
-        For i As Integer = 0 To values.Length - 1
+        For i As Integer = 0 To values.Length - 2
             row.Cells(i + 1).Value = values(i)
         Next
+        row.DataGridView.CurrentCell = row.Cells(values.Length)
+        row.DataGridView.BeginEdit(True)
+        row.DataGridView.EditingControl.Text = Convert.ToString(values.Last(), Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     <Fact>
@@ -21,10 +25,9 @@ Public Class VentasTests
         WithDialog(Of frmVenta)(Function(m) m.Button1,
             Sub(f)
                 f.BindingNavigatorAddNewItem.PerformClick()
-                Type(f.DataGridView1.Rows(0), fecha, 1001L, 7L, 2, 1.5F, 3.0F)
+                Type(f.DataGridView1.Rows(f.VentasBindingSource.Position), fecha, 1001L, 7L, 2, 1.5F, 3.0F)
                 f.BindingNavigatorAddNewItem.PerformClick()
-                f.BindingNavigatorMoveLastItem.PerformClick()
-                Type(f.DataGridView1.Rows(1), fecha.AddDays(1), 1002L, 8L, 1, 4.25F, 4.25F)
+                Type(f.DataGridView1.Rows(f.VentasBindingSource.Position), fecha.AddDays(1), 1002L, 8L, 1, 4.25F, 4.25F)
                 f.VentasBindingNavigatorSaveItem.PerformClick()
             End Sub)
         WithDialog(Of frmVenta)(Function(m) m.Button1,
@@ -32,7 +35,7 @@ Public Class VentasTests
                 Assert.Equal({"12/15/2026 10:30:00/1001/7/2/1.5/3", "12/16/2026 10:30:00/1002/8/1/4.25/4.25"}, Sales(f))
                 ids = f.DrugstoreDataSet.ventas.Select(Function(v) v.idm).ToArray()
                 Assert.All(ids, Sub(idm) Assert.True(idm > 0))
-                f.DataGridView1.Rows(0).Cells(4).Value = 3
+                Type(f.DataGridView1.Rows(0), fecha, 1001L, 7L, 3)
                 f.BindingNavigatorMoveLastItem.PerformClick()
                 f.BindingNavigatorDeleteItem.PerformClick()
                 f.VentasBindingNavigatorSaveItem.PerformClick()
