@@ -93,7 +93,7 @@ Friend Module TestSupport
         control.DataBindings(0).WriteValue()
     End Sub
 
-    ' Types a value into a control and stays in it, as the last field before "Guardar datos".
+    ' Types a value into a control and stays in it, as a last field before "Guardar datos" or "Agregar nuevo".
     Public Sub TypeIn(control As Control, value As String)
         control.FindForm().ActiveControl = control
         control.Text = value
