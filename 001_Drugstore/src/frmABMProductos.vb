@@ -48,10 +48,11 @@ Public Class frmABMProductos
             Me.ProductosBindingSource.RemoveFilter()
         Else
             ' Both * and % act as wildcards here, so the text matches anywhere in the description.
-            ' Single quotes are doubled to keep the literal closed.
+            ' Single quotes are doubled to keep the literal closed, and *, %, [ and ] typed in the text
+            ' are bracketed so that they match themselves.
             ' Mono keeps a position past a shorter list: the search starts from the first row.
             Me.ProductosBindingSource.MoveFirst()
-            Me.ProductosBindingSource.Filter = "descripcion LIKE '*" & Replace(Trim(txtBuscoDesc.Text), "'", "''") + "%'"
+            Me.ProductosBindingSource.Filter = "descripcion LIKE '*" & Replace(System.Text.RegularExpressions.Regex.Replace(Trim(txtBuscoDesc.Text), "[*%\[\]]", "[$0]"), "'", "''") + "%'"
         End If
     End Sub
 

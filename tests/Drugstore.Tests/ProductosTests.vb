@@ -65,7 +65,7 @@ Public Class ProductosTests
     <Fact>
     Public Sub SearchKeepsTheProductsWhoseDescriptionHoldsTheText()
         Dim categoria As Long = AddCategory("Varios")
-        For Each descripcion As String In {"Ibuprofeno 400", "Ibuprofeno 600", "Paracetamol 500", "Crema D'Agua"}
+        For Each descripcion As String In {"Ibuprofeno 400", "Ibuprofeno 600", "Paracetamol 500", "Crema D'Agua", "Gel 50% [aloe]"}
             AddProduct(categoria, descripcion, 5, 1)
         Next
         Dim form As frmABMProductos = Open()
@@ -80,12 +80,14 @@ Public Class ProductosTests
         Assert.Equal("Ibuprofeno 600", form.DescripcionTextBox.Text)
         form.txtBuscoDesc.Text = "D'Ag"
         Assert.Equal({"Crema D'Agua"}, shown())
+        form.txtBuscoDesc.Text = "50% [a"
+        Assert.Equal({"Gel 50% [aloe]"}, shown())
         form.txtBuscoDesc.Text = "   "
-        Assert.Equal(4, shown().Length)
+        Assert.Equal(5, shown().Length)
         form.txtBuscoDesc.Text = "500"
         Assert.Equal({"Paracetamol 500"}, shown())
         form.ProductosLimpiarBindingItem.PerformClick()
-        Assert.Equal(4, shown().Length)
+        Assert.Equal(5, shown().Length)
         Assert.Equal("", form.txtBuscoDesc.Text)
     End Sub
 
